@@ -44,4 +44,16 @@ Namespace Host
             End Get
         End Property
     End Class
+    
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()>  _
+    Friend Module SettingsProvider
+        
+        Friend ReadOnly Property Settings() As Global.App.Host.AppSettings
+            Get
+                Return Global.App.Host.AppSettings.Default
+            End Get
+        End Property
+    End Module
 End Namespace
